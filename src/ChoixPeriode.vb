@@ -1,0 +1,3 @@
+Public Class ChoixPeriode
+
+End Class
