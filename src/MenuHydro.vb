@@ -327,4 +327,8 @@ Partial Public Class MenuHydro
 
 #End Region
 
+    Private Sub MenuHydro_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Me.Text = "Menu Hydro " & General.version
+    End Sub
+
 End Class
