@@ -1050,7 +1050,7 @@ Partial Class MenuHydro
         '
         'TxtKmoyenCaniveau
         '
-        Me.TxtKmoyenCaniveau.Location = New System.Drawing.Point(185, 22)
+        Me.TxtKmoyenCaniveau.Location = New System.Drawing.Point(160, 22)
         Me.TxtKmoyenCaniveau.Name = "TxtKmoyenCaniveau"
         Me.TxtKmoyenCaniveau.Size = New System.Drawing.Size(80, 20)
         Me.TxtKmoyenCaniveau.TabIndex = 1
@@ -1065,7 +1065,7 @@ Partial Class MenuHydro
         '
         'TxtSectCaniveau
         '
-        Me.TxtSectCaniveau.Location = New System.Drawing.Point(185, 54)
+        Me.TxtSectCaniveau.Location = New System.Drawing.Point(160, 54)
         Me.TxtSectCaniveau.Name = "TxtSectCaniveau"
         Me.TxtSectCaniveau.Size = New System.Drawing.Size(80, 20)
         Me.TxtSectCaniveau.TabIndex = 3
@@ -1080,7 +1080,7 @@ Partial Class MenuHydro
         '
         'TxtPermCaniveau
         '
-        Me.TxtPermCaniveau.Location = New System.Drawing.Point(185, 86)
+        Me.TxtPermCaniveau.Location = New System.Drawing.Point(160, 86)
         Me.TxtPermCaniveau.Name = "TxtPermCaniveau"
         Me.TxtPermCaniveau.Size = New System.Drawing.Size(80, 20)
         Me.TxtPermCaniveau.TabIndex = 5
@@ -1095,7 +1095,7 @@ Partial Class MenuHydro
         '
         'TxtRayCaniveau
         '
-        Me.TxtRayCaniveau.Location = New System.Drawing.Point(185, 118)
+        Me.TxtRayCaniveau.Location = New System.Drawing.Point(160, 118)
         Me.TxtRayCaniveau.Name = "TxtRayCaniveau"
         Me.TxtRayCaniveau.Size = New System.Drawing.Size(80, 20)
         Me.TxtRayCaniveau.TabIndex = 7
@@ -1110,7 +1110,7 @@ Partial Class MenuHydro
         '
         'TxtVitesseCaniveau
         '
-        Me.TxtVitesseCaniveau.Location = New System.Drawing.Point(185, 150)
+        Me.TxtVitesseCaniveau.Location = New System.Drawing.Point(160, 150)
         Me.TxtVitesseCaniveau.Name = "TxtVitesseCaniveau"
         Me.TxtVitesseCaniveau.Size = New System.Drawing.Size(80, 20)
         Me.TxtVitesseCaniveau.TabIndex = 9
@@ -1125,7 +1125,7 @@ Partial Class MenuHydro
         '
         'TxtDebitCaniveau
         '
-        Me.TxtDebitCaniveau.Location = New System.Drawing.Point(185, 182)
+        Me.TxtDebitCaniveau.Location = New System.Drawing.Point(160, 182)
         Me.TxtDebitCaniveau.Name = "TxtDebitCaniveau"
         Me.TxtDebitCaniveau.Size = New System.Drawing.Size(80, 20)
         Me.TxtDebitCaniveau.TabIndex = 11

@@ -331,4 +331,91 @@ Partial Public Class MenuHydro
         Me.Text = "Menu Hydro " & General.version
     End Sub
 
+    ''' <summary>
+    ''' Écoulement uniforme, par Manning-Strickler, dans une section trapézoïdale de largeur au fond
+    ''' b, de hauteur d'eau h et de fruits de berges m1 et m2 (nuls pour un caniveau rectangulaire).
+    ''' Le coefficient moyen combine ceux du fond et des berges sur le périmètre mouillé. Rend K
+    ''' moyen, la section, le périmètre mouillé, le rayon hydraulique, la vitesse et le débit.
+    ''' </summary>
+    Private Function Ecoulement(b, h, m1, m2, I, Kfond, Kberges) As Double()
+        Dim Pberges = h * (Math.Sqrt(1 + m1 ^ 2) + Math.Sqrt(1 + m2 ^ 2))
+        Dim Perimetre = b + Pberges
+        K = (Perimetre / (b / Kfond ^ 1.5 + Pberges / Kberges ^ 1.5)) ^ (2 / 3)
+        Section = h * (b + (m1 + m2) * h / 2)
+        Rh = Section / Perimetre
+        Vitesse = K * Rh ^ (2 / 3) * Math.Sqrt(I)
+        Return {K, Section, Perimetre, Rh, Vitesse, Vitesse * Section}
+    End Function
+
+    ''' <summary>
+    ''' Vrai, après un message qui le nomme, quand l'un des champs est vide ou nul.
+    ''' </summary>
+    Private Function Manque(Champs As TextBox(), Noms As String()) As Boolean
+        For i As Integer = 0 To Champs.Length - 1
+            If Val(Champs(i).Text) = 0 Then
+                MsgBox("Donnée manquante : " & Noms(i))
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
+    Private Sub Affiche(Resultats As Double(), ParamArray Champs() As TextBox)
+        For i As Integer = 0 To Champs.Length - 1
+            Champs(i).Text = Format(Resultats(i), "0.000")
+        Next
+    End Sub
+
+    Private Function CalculFosse() As Double()
+        If Manque({TxtHtFosse, TxtPenteFosse, TxtStricKfond1, TxtStricKberge1}, {"hauteur d'eau", "pente", "Strickler du fond", "Strickler des berges"}) Then Return Nothing
+        Return Ecoulement(Val(TxtLargFond.Text), Val(TxtHtFosse.Text), Val(TxtFruitBerg1.Text), Val(TxtFruitBerg2.Text), Val(TxtPenteFosse.Text), Val(TxtStricKfond1.Text), Val(TxtStricKberge1.Text))
+    End Function
+
+    Private Sub BtDefautFosse_Click(sender As Object, e As EventArgs) Handles BtDefautFosse.Click
+        TxtLargFond.Text = "0.50" : TxtHtFosse.Text = "0.50"
+        TxtFruitBerg1.Text = "1.5" : TxtFruitBerg2.Text = "1.5"
+        TxtPenteFosse.Text = "0.005"
+        TxtStricKfond1.Text = "40" : TxtStricKberge1.Text = "30"
+    End Sub
+
+    Private Sub PictFossCalc_Click(sender As Object, e As EventArgs) Handles PictFossCalc.Click
+        Dim Resultats = CalculFosse()
+        If Resultats IsNot Nothing Then Affiche(Resultats, TxtStriKmoyen)
+    End Sub
+
+    Private Sub BtResultFosse_Click(sender As Object, e As EventArgs) Handles BtResultFosse.Click
+        Dim Resultats = CalculFosse()
+        If Resultats IsNot Nothing Then Affiche(Resultats, TxtStriKmoyen, TxtSecHydro, TxtPermMouil, TxtRayHydro, TxtVitesseFosse, TxtDebitFosse)
+    End Sub
+
+    Private Sub BtDefautCaniveau_Click(sender As Object, e As EventArgs) Handles BtDefautCaniveau.Click
+        TxtLargCaniveau.Text = "0.30" : TxtHautCaniveau.Text = "0.20"
+        TxtPenteCaniveau.Text = "0.01"
+        TxtKradierCaniveau.Text = "80" : TxtKbajoyerCaniveau.Text = "70"
+    End Sub
+
+    Private Sub BtResultCaniveau_Click(sender As Object, e As EventArgs) Handles BtResultCaniveau.Click
+        If Manque({TxtHautCaniveau, TxtPenteCaniveau, TxtKradierCaniveau, TxtKbajoyerCaniveau}, {"hauteur d'eau", "pente", "Strickler du radier", "Strickler des bajoyers"}) Then Exit Sub
+        Affiche(Ecoulement(Val(TxtLargCaniveau.Text), Val(TxtHautCaniveau.Text), 0, 0, Val(TxtPenteCaniveau.Text), Val(TxtKradierCaniveau.Text), Val(TxtKbajoyerCaniveau.Text)),
+                TxtKmoyenCaniveau, TxtSectCaniveau, TxtPermCaniveau, TxtRayCaniveau, TxtVitesseCaniveau, TxtDebitCaniveau)
+    End Sub
+
+    ''' <summary>
+    ''' Ouvre la fenêtre d'aide sur un exemple : SelectAide hors de 1 à 4 garde sa présentation.
+    ''' </summary>
+    Private Sub AfficheExemple(Titre As String, Illustration As Image)
+        General.SelectAide = 0
+        Aideruissellement.Show()
+        Aideruissellement.LblTitreRuiss.Text = Titre
+        Aideruissellement.PictureRuiss.Image = Illustration
+    End Sub
+
+    Private Sub PictFossAide_Click(sender As Object, e As EventArgs) Handles PictFossAide.Click
+        AfficheExemple("Exemple de fossé trapézoïdal", My.Resources.ExempleFosseT)
+    End Sub
+
+    Private Sub BTstopFoss_Click(sender As Object, e As EventArgs) Handles BTstopFoss.Click, BtStopCaniveau.Click
+        Me.Close()
+    End Sub
+
 End Class

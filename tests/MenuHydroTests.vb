@@ -21,4 +21,59 @@ Public Class MenuHydroTests
         Assert.Equal({"Débit", "Collecteur", "Fossé", "Caniveau"}, Menu.TabGene.TabPages.Cast(Of TabPage).Select(Function(Page) Page.Text))
     End Sub
 
+    ''' <summary>
+    ''' A picture box has no PerformClick, so its Click is raised the way a mouse click ends.
+    ''' </summary>
+    Private Shared Sub Clique(Image As PictureBox)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Image, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Textes(ParamArray Champs() As TextBox) As String()
+        Return Champs.Select(Function(Champ) Champ.Text).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Fosse_DefautThenCalcul_GivesTheWorkedResults()
+        Menu.TabGene.SelectedTab = Menu.TabFosse
+        Menu.BtDefautFosse.PerformClick()
+        Menu.BtResultFosse.PerformClick()
+        Assert.Equal({"31.626", "0.625", "2.303", "0.271", "0.937", "0.586"},
+                     Textes(Menu.TxtStriKmoyen, Menu.TxtSecHydro, Menu.TxtPermMouil, Menu.TxtRayHydro, Menu.TxtVitesseFosse, Menu.TxtDebitFosse))
+    End Sub
+
+    <Fact>
+    Public Sub Fosse_MeanCoefficientAlone_WritesOnlyK()
+        Menu.TabGene.SelectedTab = Menu.TabFosse
+        Menu.BtDefautFosse.PerformClick()
+        Clique(Menu.PictFossCalc)
+        Assert.Equal("31.626", Menu.TxtStriKmoyen.Text)
+        Assert.Equal("", Menu.TxtDebitFosse.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Caniveau_DefautThenCalcul_GivesTheWorkedResults()
+        Menu.TabGene.SelectedTab = Menu.TabCaniveau
+        Menu.BtDefautCaniveau.PerformClick()
+        Menu.BtResultCaniveau.PerformClick()
+        Assert.Equal({"73.883", "0.060", "0.700", "0.086", "1.436", "0.086"},
+                     Textes(Menu.TxtKmoyenCaniveau, Menu.TxtSectCaniveau, Menu.TxtPermCaniveau, Menu.TxtRayCaniveau, Menu.TxtVitesseCaniveau, Menu.TxtDebitCaniveau))
+    End Sub
+
+    <Fact>
+    Public Sub Fosse_Example_OpensTheHelpOnTheDitch()
+        Menu.TabGene.SelectedTab = Menu.TabFosse
+        Clique(Menu.PictFossAide)
+        Dim Aide = My.MyProject.Forms.Aideruissellement
+        Assert.True(Aide.Visible)
+        Assert.Equal("Exemple de fossé trapézoïdal", Aide.LblTitreRuiss.Text)
+        Assert.True(Aide.PictureRuiss.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Stop_ClosesTheMainWindow()
+        Menu.TabGene.SelectedTab = Menu.TabCaniveau
+        Menu.BtStopCaniveau.PerformClick()
+        Assert.True(Menu.IsDisposed)
+    End Sub
+
 End Class
