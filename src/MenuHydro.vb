@@ -401,17 +401,81 @@ Partial Public Class MenuHydro
     End Sub
 
     ''' <summary>
+    ''' Ouvre la fenêtre d'aide sur le choix donné ; une fenêtre déjà ouverte est d'abord fermée,
+    ''' pour que son Load montre le nouveau contenu.
+    ''' </summary>
+    Private Sub OuvreAide(Choix As Integer)
+        Aideruissellement.Close()
+        General.SelectAide = Choix
+        Aideruissellement.Show()
+    End Sub
+
+    ''' <summary>
     ''' Ouvre la fenêtre d'aide sur un exemple : SelectAide hors de 1 à 4 garde sa présentation.
     ''' </summary>
     Private Sub AfficheExemple(Titre As String, Illustration As Image)
-        General.SelectAide = 0
-        Aideruissellement.Show()
+        OuvreAide(0)
         Aideruissellement.LblTitreRuiss.Text = Titre
         Aideruissellement.PictureRuiss.Image = Illustration
     End Sub
 
     Private Sub PictFossAide_Click(sender As Object, e As EventArgs) Handles PictFossAide.Click
         AfficheExemple("Exemple de fossé trapézoïdal", My.Resources.ExempleFosseT)
+    End Sub
+
+    Private Sub BtDiamBassin_Click(sender As Object, e As EventArgs) Handles BtDiamBassin.Click
+        If Manque({TextDebitCalcBassin, TextPente2, TextManning2}, {"débit", "pente", "coefficient de Strickler"}) Then Exit Sub
+        Debit = Val(TextDebitCalcBassin.Text) : Pente = Val(TextPente2.Text) : K = Val(TextManning2.Text)
+        Diametre = (4 ^ (5 / 3) * Debit / (Math.PI * K * Math.Sqrt(Pente))) ^ (3 / 8) * 1000
+        TextDiamIntMini.Text = Format(Diametre, "0.0")
+        Diametre = General.Arrondi(Diametre)
+        TextDiamRetenu.Text = Format(Diametre, "0")
+        Section = Math.PI * (Diametre / 1000) ^ 2 / 4
+        Vitesse = K * (Diametre / 4000) ^ (2 / 3) * Math.Sqrt(Pente)
+        TextDebRetenu.Text = Format(Vitesse * Section, "0.000")
+        TextVitesse2.Text = Format(Vitesse, "0.000")
+        Taux = General.RhF(Debit / (Vitesse * Section)) * 100
+        TextTaux2.Text = Format(Taux, "0.0")
+        TextDébit2.Text = TextDebitCalcBassin.Text
+        TabGene.SelectedTab = TabPageCollecteur
+    End Sub
+
+    Private Sub BtAideBassin_Click(sender As Object, e As EventArgs) Handles BtAideBassin.Click
+        If RadioRation.Checked Then OuvreAide(2)
+        If RadioSuperF.Checked Then OuvreAide(3)
+    End Sub
+
+    Private Sub PictInfos_Click(sender As Object, e As EventArgs) Handles PictInfos.Click
+        OuvreAide(4)
+    End Sub
+
+    Private Sub BtExemple1_Click(sender As Object, e As EventArgs) Handles BtExemple1.Click
+        AfficheExemple("Exemple de la méthode rationnelle", My.Resources.ExempleBassinRation)
+    End Sub
+
+    Private Sub BtExemple2_Click(sender As Object, e As EventArgs) Handles BtExemple2.Click
+        AfficheExemple("Exemple de la méthode superficielle", My.Resources.ExempleBassinSuperF)
+    End Sub
+
+    Private Sub AfficheTexte(Rtf As String)
+        Txt_1.Rtf = Rtf
+        PanelAffTxt.Visible = True
+    End Sub
+
+    Private Sub BtAideBassinRetenu_Click(sender As Object, e As EventArgs) Handles BtAideBassinRetenu.Click
+        AfficheTexte(My.Resources.Methode_Retenue_Bassin)
+    End Sub
+
+    Private Sub ToolCours_Click(sender As Object, e As EventArgs) Handles ToolCours.Click
+        AfficheTexte(My.Resources.Cours_Hydraulique_MC_2020)
+    End Sub
+
+    Private Sub BtRetourTxT_Click(sender As Object, e As EventArgs) Handles BtRetourTxT.Click
+        PanelAffTxt.Visible = False
+    End Sub
+
+    Private Sub ToolStripApropos_Click(sender As Object, e As EventArgs) Handles ToolStripApropos.Click
+        MsgBox("Menu Hydro " & General.version, MsgBoxStyle.Information, "A propos")
     End Sub
 
     Private Sub BTstopFoss_Click(sender As Object, e As EventArgs) Handles BTstopFoss.Click, BtStopCaniveau.Click

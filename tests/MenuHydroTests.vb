@@ -70,6 +70,49 @@ Public Class MenuHydroTests
     End Sub
 
     <Fact>
+    Public Sub DiamBassin_SizesTheCollectorAndShowsItsTab()
+        Menu.TextDebitCalcBassin.Text = "0.5"
+        Menu.TextPente2.Text = "0.005"
+        Menu.TextManning2.Text = "70"
+        Menu.BtDiamBassin.PerformClick()
+        Assert.Equal({"655.4", "665", "0.520", "1.497", "78.7", "0.5"},
+                     Textes(Menu.TextDiamIntMini, Menu.TextDiamRetenu, Menu.TextDebRetenu, Menu.TextVitesse2, Menu.TextTaux2, Menu.TextDébit2))
+        Assert.Same(Menu.TabPageCollecteur, Menu.TabGene.SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub AideBassin_ShowsTheCheckedMethodEvenWhenTheHelpIsOpen()
+        Menu.BtAideBassin.PerformClick()
+        Assert.Equal("Méthode de calcul Rationnelle", My.MyProject.Forms.Aideruissellement.LblTitreRuiss.Text)
+        Menu.RadioSuperF.Checked = True
+        Menu.BtAideBassin.PerformClick()
+        Assert.Equal("Méthode de calcul Superficielle", My.MyProject.Forms.Aideruissellement.LblTitreRuiss.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PictInfos_ShowsTheConcentrationTimeFormulas()
+        Clique(Menu.PictInfos)
+        Dim Aide = My.MyProject.Forms.Aideruissellement
+        Assert.Equal("Méthodes de Calcul des Temps de concentration", Aide.LblTitreRuiss.Text)
+        Assert.True(Aide.RichTextFormules.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Exemple2_OpensTheHelpOnTheSuperficialExample()
+        Menu.BtExemple2.PerformClick()
+        Assert.Equal("Exemple de la méthode superficielle", My.MyProject.Forms.Aideruissellement.LblTitreRuiss.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AideBassinRetenu_ShowsItsTextUntilRetour()
+        Menu.BtAideBassinRetenu.PerformClick()
+        Assert.True(Menu.PanelAffTxt.Visible)
+        Assert.Contains("Méthode retenue pour le bassin", Menu.Txt_1.Text)
+        Menu.BtRetourTxT.PerformClick()
+        Assert.False(Menu.PanelAffTxt.Visible)
+    End Sub
+
+    <Fact>
     Public Sub Stop_ClosesTheMainWindow()
         Menu.TabGene.SelectedTab = Menu.TabCaniveau
         Menu.BtStopCaniveau.PerformClick()
