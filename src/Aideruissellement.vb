@@ -69,7 +69,7 @@ Public Class Aideruissellement
         Me.Width = 850
         Me.Height = 600
 
-        RichTextFormules.SelectedRtf = My.Resources.FormTpsConc
+        RichTextFormules.Rtf = My.Resources.FormTpsConc
         ' Selects the first case-sensitive "Text" match, so the font and colour below apply only
         ' to whatever is then selected.
         RichTextFormules.Find("Text", RichTextBoxFinds.MatchCase)

@@ -106,17 +106,17 @@ Module General
         ' CInt rounds halves to even, so 2.5 gives 0.
         Chiffre = CInt(Diammini / 5)
         Resultat = Chiffre * 5
-        ' Result is a multiple of 5 at or above the input: 212 gives 220, 208 gives 210.
-        If Diammini > Resultat Then Resultat = Resultat + 10
-        ' Only inputs from -2.5 to 0 end at zero.
+        ' Result is the multiple of 5 at or above the input: 212 gives 215, 208 gives 210.
+        If Diammini > Resultat Then Resultat = Resultat + 5
+        ' Only inputs above -5 and up to 0 end at zero.
         If Resultat = 0 Then MsgBox("Attention Valeur Arrondie = Null = 0 !!!")
         Return (Resultat)
     End Function
     Function Arrondmm(Lgm)
         Chiffre = CInt(Lgm / 5)
         Resultat = Chiffre * 5
-        ' Adds only 1, so 212 gives 211 and 208 gives 210.
-        If Lgm > Resultat Then Resultat = Resultat + 1
+        ' Result is the multiple of 5 at or above the input: 212 gives 215, 208 gives 210.
+        If Lgm > Resultat Then Resultat = Resultat + 5
         If Resultat = 0 Then MsgBox("Attention Valeur Arrondie = Null = 0 !!!")
         Return (Resultat)
     End Function
@@ -129,8 +129,8 @@ Module General
         While j <= Nl
             Ligne = Aff1(ChoixRegion, j)
             sep = Strings.Split(Ligne, ";")
-            ' A short or malformed row stops at the failing field, so values from earlier rows can
-            ' remain.
+            ' A short row stops at the failing field and leaves its coefficients at zero and its
+            ' boxes empty, not at the values of an earlier row.
             Try
                 chaine = sep(1) : Dim chaine2 As String = sep(2)
                 PeriodF = sep(0) : aF = Val(sep(1)) : bF = Val(sep(2))
@@ -139,7 +139,8 @@ Module General
                 ChoixPeriode.TextaF.Text = chaine
                 ChoixPeriode.TextbF.Text = chaine2
             Catch ex As Exception
-
+                aF = 0 : bF = 0 : Kk = 0 : Uu = 0 : Vv = 0 : Ww = 0 : Coef = 0
+                ChoixPeriode.TextaF.Text = "" : ChoixPeriode.TextbF.Text = ""
             End Try
 
             ' Reads rows 0 to An; if An exceeds the row count, row Nl is the last one read.

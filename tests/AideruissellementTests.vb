@@ -25,6 +25,7 @@ Public Class AideruissellementTests
     Public Sub Toolbar_SwitchesTheHelpAndRetourCloses()
         General.SelectAide = 4
         Aide.Show()
+        Dim Formules = Aide.RichTextFormules.Text
         Dim Attendus = {
             (Aide.ToolStripRuissellement, "Coefficient de Ruissellement"),
             (Aide.ToolStripFrance, "Carte de FRANCE"),
@@ -39,6 +40,7 @@ Public Class AideruissellementTests
         Next
         Aide.ToolStripFormule.PerformClick()
         Assert.True(Aide.RichTextFormules.Visible)
+        Assert.Equal(Formules, Aide.RichTextFormules.Text)
         Aide.ToolStripRetour.PerformClick()
         Assert.True(Aide.IsDisposed)
     End Sub

@@ -7,9 +7,9 @@ Public Class GeneralTests
 
     <Fact>
     Public Sub Arrondi_And_Arrondmm_RoundToTheStepAbove()
-        Assert.Equal(220, CInt(General.Arrondi(212)))
+        Assert.Equal(215, CInt(General.Arrondi(212)))
         Assert.Equal(210, CInt(General.Arrondi(208)))
-        Assert.Equal(211, CInt(General.Arrondmm(212)))
+        Assert.Equal(215, CInt(General.Arrondmm(212)))
         Assert.Equal(210, CInt(General.Arrondmm(208)))
     End Sub
 

@@ -75,7 +75,7 @@ Public Class MenuHydroTests
         Menu.TextPente2.Text = "0.005"
         Menu.TextManning2.Text = "70"
         Menu.BtDiamBassin.PerformClick()
-        Assert.Equal({"655.4", "665", "0.520", "1.497", "78.7", "0.5"},
+        Assert.Equal({"655.4", "660", "0.509", "1.489", "80.3", "0.5"},
                      Textes(Menu.TextDiamIntMini, Menu.TextDiamRetenu, Menu.TextDebRetenu, Menu.TextVitesse2, Menu.TextTaux2, Menu.TextDébit2))
         Assert.Same(Menu.TabPageCollecteur, Menu.TabGene.SelectedTab)
     End Sub
