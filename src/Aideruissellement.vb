@@ -1,5 +1,5 @@
 Public Class Aideruissellement
-    Private Sub Aideruissellemnt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Aideruissellement_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Values other than 1 to 4 keep the designer layout. Case 1 also keeps the designer's
         ' image and title, the runoff coefficient table.
         Select Case General.SelectAide
@@ -51,11 +51,7 @@ Public Class Aideruissellement
         PictureRuiss.Image = My.Resources.Ruisselement
     End Sub
 
-    ''' <summary>
-    ''' This handler is wired to the Formules button, not to Méthode Rationnelle; that button uses
-    ''' ToolStripRationnelle_Click_1.
-    ''' </summary>
-    Private Sub ToolStripRationnelle_Click(sender As Object, e As EventArgs) Handles ToolStripFormule.Click
+    Private Sub ToolStripFormule_Click(sender As Object, e As EventArgs) Handles ToolStripFormule.Click
         AffMethRTF()
     End Sub
 
@@ -79,7 +75,7 @@ Public Class Aideruissellement
         RichTextFormules.Size = New Drawing.Size(830, 500)
     End Sub
 
-    Private Sub ToolStripRationnelle_Click_1(sender As Object, e As EventArgs) Handles ToolStripRationnelle.Click
+    Private Sub ToolStripRationnelle_Click(sender As Object, e As EventArgs) Handles ToolStripRationnelle.Click
         NormalAff()
         LblTitreRuiss.Text = "Méthode de calcul Rationnelle"
         PictureRuiss.Image = My.Resources.Methode_Rationnelle
