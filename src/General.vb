@@ -121,7 +121,7 @@ Module General
         Return (Resultat)
     End Function
     Function Monta(ChoixRegion, An)
-        Dim Ligne = "Nom Prenom"
+        Dim Ligne As String
         Dim chaine As String
         Dim Nl As Integer
         ' j is the module-wide counter, reset here.
@@ -156,15 +156,15 @@ Module General
         Return (aF)
     End Function
     Function Fnmax3(ByVal x, ByVal y, ByVal z)
-        Dim min As Object
-        If x >= y Then min = x Else min = y
-        If z >= min Then min = z
-        Return (min)
+        Dim max As Object
+        If x >= y Then max = x Else max = y
+        If z >= max Then max = z
+        Return (max)
     End Function
     Function Fnmax2(x, ByVal y)
-        Dim min As Object
-        If x >= y Then min = x Else min = y
-        Return (min)
+        Dim max As Object
+        If x >= y Then max = x Else max = y
+        Return (max)
     End Function
     Function Fnmin2(ByVal x, ByVal y)
         Dim min As Object
